@@ -1,10 +1,13 @@
 Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' Double.Parse uses the current culture and throws on empty or non-numeric text, as right
-        ' after the clear button.
-        Dim wavePeriod As Double = Double.Parse(period.Text)
-        Dim waveHeight As Double = Double.Parse(wheight.Text)
-        Dim grainSize As Double = Double.Parse(particle.Text)
+        ' Double.TryParse uses the current culture and fails on empty or non-numeric text, as right
+        ' after the clear button; the input is then reported and nothing is computed.
+        Dim wavePeriod As Double, waveHeight As Double, grainSize As Double
+        If Not Double.TryParse(period.Text, wavePeriod) OrElse Not Double.TryParse(wheight.Text, waveHeight) _
+            OrElse Not Double.TryParse(particle.Text, grainSize) Then
+            MessageBox.Show("請輸入數值")
+            Exit Sub
+        End If
         ' The field is labelled in millimetres; dividing by 1000 passes metres, so 0.2 mm becomes
         ' 0.0002 m.
         grainSize = grainSize / 1000

@@ -38,7 +38,22 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub Compute_EmptyFieldRaisesFormatException()
-        Assert.Throws(Of FormatException)(Sub() Compute("2", "", "0.2").Dispose())
+    Public Sub Compute_AfterClearReportsInputAndComputesNothing()
+        Dim reported As Boolean
+        Using f = Compute("2", "8", "0.2"), closer As New Timer With {.Interval = 200}
+            f.Button2.PerformClick()
+            ' The message box runs its own message loop; the timer closes it from there.
+            AddHandler closer.Tick, Sub()
+                                        For Each dialog In Application.OpenForms.Cast(Of Form).Where(Function(o) o IsNot f).ToList()
+                                            reported = True
+                                            dialog.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+            f.Button1.PerformClick()
+            closer.Stop()
+            Assert.True(reported)
+            Assert.Equal("", f.depthC1.Text.Trim())
+        End Using
     End Sub
 End Class
