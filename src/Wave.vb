@@ -62,7 +62,6 @@ Public Class Wave
 
                 Dim sinh_kd As Double = Math.Sinh(kd)
                 Dim cosh_kd As Double = Math.Cosh(kd)
-                Dim cothkd As Double = cosh_kd / sinh_kd
                 Dim tanhkd As Double = sinh_kd / cosh_kd
                 Dim sinh_2kd As Double = Math.Sinh(2.0 * kd)
                 ' The shoaling coefficient tends to 1 as kd grows.
